@@ -25,7 +25,7 @@ Partial Class frmSETbox
         Me.txthtml_child = New System.Windows.Forms.TextBox()
         Me.cmdset = New System.Windows.Forms.Button()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmdcancel = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'txthtml_child
@@ -58,23 +58,23 @@ Partial Class frmSETbox
         Me.Label16.TabIndex = 25
         Me.Label16.Text = "設定するhtmlタグを貼り付けてください。"
         '
-        'Button1
+        'cmdcancel
         '
-        Me.Button1.AutoSize = True
-        Me.Button1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.Location = New System.Drawing.Point(425, 15)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(80, 36)
-        Me.Button1.TabIndex = 26
-        Me.Button1.Text = "設定せずに" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "閉じる"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdcancel.AutoSize = True
+        Me.cmdcancel.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmdcancel.Location = New System.Drawing.Point(425, 15)
+        Me.cmdcancel.Name = "cmdcancel"
+        Me.cmdcancel.Size = New System.Drawing.Size(80, 36)
+        Me.cmdcancel.TabIndex = 26
+        Me.cmdcancel.Text = "設定せずに" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "閉じる"
+        Me.cmdcancel.UseVisualStyleBackColor = True
         '
         'frmSETbox
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(513, 367)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmdcancel)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.cmdset)
         Me.Controls.Add(Me.txthtml_child)
@@ -89,5 +89,5 @@ Partial Class frmSETbox
     Friend WithEvents txthtml_child As System.Windows.Forms.TextBox
     Friend WithEvents cmdset As System.Windows.Forms.Button
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdcancel As System.Windows.Forms.Button
 End Class

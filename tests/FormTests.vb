@@ -57,7 +57,7 @@ Public Class FormTests
         Answer("<p>kept</p>", Sub(d) d.cmdset.PerformClick())
         Answer("<p>no</p>", Sub(d) d.Close())
         Assert.Equal("<p>kept</p>", main.txthtml.Text)
-        Answer("<p>no</p>", Sub(d) d.Button1.PerformClick())
+        Answer("<p>no</p>", Sub(d) d.cmdcancel.PerformClick())
         Assert.Equal("<p>kept</p>", main.txthtml.Text)
     End Sub
 End Class
